@@ -27,8 +27,8 @@ Partial Class Form1
         Me.protagonist = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.antagonist = New System.Windows.Forms.Label()
-        Me.hdghshfg = New System.Windows.Forms.Label()
-        Me.label1232 = New System.Windows.Forms.Label()
+        Me.locationCaption = New System.Windows.Forms.Label()
+        Me.attackCaption = New System.Windows.Forms.Label()
         Me.local = New System.Windows.Forms.Label()
         Me.attack = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -80,23 +80,23 @@ Partial Class Form1
         Me.antagonist.Size = New System.Drawing.Size(0, 13)
         Me.antagonist.TabIndex = 4
         '
-        'hdghshfg
+        'locationCaption
         '
-        Me.hdghshfg.AutoSize = True
-        Me.hdghshfg.Location = New System.Drawing.Point(10, 210)
-        Me.hdghshfg.Name = "hdghshfg"
-        Me.hdghshfg.Size = New System.Drawing.Size(51, 13)
-        Me.hdghshfg.TabIndex = 5
-        Me.hdghshfg.Text = "Location:"
+        Me.locationCaption.AutoSize = True
+        Me.locationCaption.Location = New System.Drawing.Point(10, 210)
+        Me.locationCaption.Name = "locationCaption"
+        Me.locationCaption.Size = New System.Drawing.Size(51, 13)
+        Me.locationCaption.TabIndex = 5
+        Me.locationCaption.Text = "Location:"
         '
-        'label1232
+        'attackCaption
         '
-        Me.label1232.AutoSize = True
-        Me.label1232.Location = New System.Drawing.Point(10, 234)
-        Me.label1232.Name = "label1232"
-        Me.label1232.Size = New System.Drawing.Size(91, 13)
-        Me.label1232.TabIndex = 6
-        Me.label1232.Text = "Method of attack:"
+        Me.attackCaption.AutoSize = True
+        Me.attackCaption.Location = New System.Drawing.Point(10, 234)
+        Me.attackCaption.Name = "attackCaption"
+        Me.attackCaption.Size = New System.Drawing.Size(91, 13)
+        Me.attackCaption.TabIndex = 6
+        Me.attackCaption.Text = "Method of attack:"
         '
         'local
         '
@@ -161,8 +161,8 @@ Partial Class Form1
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.attack)
         Me.Controls.Add(Me.local)
-        Me.Controls.Add(Me.label1232)
-        Me.Controls.Add(Me.hdghshfg)
+        Me.Controls.Add(Me.attackCaption)
+        Me.Controls.Add(Me.locationCaption)
         Me.Controls.Add(Me.antagonist)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.protagonist)
@@ -181,8 +181,8 @@ Partial Class Form1
     Friend WithEvents protagonist As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents antagonist As System.Windows.Forms.Label
-    Friend WithEvents hdghshfg As System.Windows.Forms.Label
-    Friend WithEvents label1232 As System.Windows.Forms.Label
+    Friend WithEvents locationCaption As System.Windows.Forms.Label
+    Friend WithEvents attackCaption As System.Windows.Forms.Label
     Friend WithEvents local As System.Windows.Forms.Label
     Friend WithEvents attack As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
