@@ -12,285 +12,285 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' These are declared without a type, so each is an Object holding Nothing until one of the
         ' If branches below assigns it.
-        Dim thing1
-        Dim thing2
-        Dim thing3
-        Dim thing4
-        Dim thing5
-        Dim thing6
+        Dim antagonistName
+        Dim attackMethod
+        Dim locationName
+        Dim target
+        Dim verb
+        Dim protagonistName
         ' One generator serves every draw in this call. The parameterless constructor seeds it
         ' from the system clock.
         Dim RandomNumber As New Random()
-        Dim number As Integer
-        Dim number2 As Integer
-        Dim number3 As Integer
-        Dim number4 As Integer
+        Dim protagonistIndex As Integer
+        Dim antagonistIndex As Integer
+        Dim locationIndex As Integer
+        Dim attackIndex As Integer
         ' Next(n) returns 0 to n - 1, so the bound must equal the number of If branches that
-        ' follow: here 12 entries, 0 to 11. A larger bound would leave thing6 as Nothing and the
-        ' label blank on some clicks. A smaller one makes the last entries unreachable.
-        number = RandomNumber.Next(12)
-        If number = 0 Then
-            thing6 = "Yellow Jogger"
+        ' follow: here 12 entries, 0 to 11. A larger bound would leave protagonistName as Nothing
+        ' and the label blank on some clicks. A smaller one makes the last entries unreachable.
+        protagonistIndex = RandomNumber.Next(12)
+        If protagonistIndex = 0 Then
+            protagonistName = "Yellow Jogger"
         End If
-        If number = 1 Then
-            thing6 = "Judge"
+        If protagonistIndex = 1 Then
+            protagonistName = "Judge"
         End If
-        If number = 2 Then
-            thing6 = "Burglar"
+        If protagonistIndex = 2 Then
+            protagonistName = "Burglar"
         End If
-        If number = 3 Then
-            thing6 = "Pirate"
+        If protagonistIndex = 3 Then
+            protagonistName = "Pirate"
         End If
-        If number = 4 Then
-            thing6 = "Swashbuckler"
+        If protagonistIndex = 4 Then
+            protagonistName = "Swashbuckler"
         End If
-        If number = 5 Then
-            thing6 = "Giraffe"
+        If protagonistIndex = 5 Then
+            protagonistName = "Giraffe"
         End If
-        If number = 6 Then
-            thing6 = "Alladin"
+        If protagonistIndex = 6 Then
+            protagonistName = "Alladin"
         End If
-        If number = 7 Then
-            thing6 = "Al the Alien"
+        If protagonistIndex = 7 Then
+            protagonistName = "Al the Alien"
         End If
-        If number = 8 Then
-            thing6 = "Street Puncher"
+        If protagonistIndex = 8 Then
+            protagonistName = "Street Puncher"
         End If
-        If number = 9 Then
-            thing6 = "Black Runner"
+        If protagonistIndex = 9 Then
+            protagonistName = "Black Runner"
         End If
-        If number = 10 Then
-            thing6 = "Referee"
+        If protagonistIndex = 10 Then
+            protagonistName = "Referee"
         End If
-        If number = 11 Then
-            thing6 = "Gorilla"
+        If protagonistIndex = 11 Then
+            protagonistName = "Gorilla"
         End If
-        protagonist.text = thing6
+        protagonist.text = protagonistName
         ' 11 antagonists, numbered 0 to 10.
-        number2 = RandomNumber.Next(11)
-        If number2 = 0 Then
-            thing1 = "Yellow Jogger"
+        antagonistIndex = RandomNumber.Next(11)
+        If antagonistIndex = 0 Then
+            antagonistName = "Yellow Jogger"
         End If
-        If number2 = 1 Then
-            thing1 = "Judge"
+        If antagonistIndex = 1 Then
+            antagonistName = "Judge"
         End If
-        If number2 = 2 Then
-            thing1 = "Kangaroo"
+        If antagonistIndex = 2 Then
+            antagonistName = "Kangaroo"
         End If
-        If number2 = 3 Then
-            thing1 = "Penguin"
+        If antagonistIndex = 3 Then
+            antagonistName = "Penguin"
         End If
-        If number2 = 4 Then
-            thing1 = "Robbiebot"
+        If antagonistIndex = 4 Then
+            antagonistName = "Robbiebot"
         End If
-        If number2 = 5 Then
-            thing1 = "Valet"
+        If antagonistIndex = 5 Then
+            antagonistName = "Valet"
         End If
-        If number2 = 6 Then
-            thing1 = "A Dinosaur"
+        If antagonistIndex = 6 Then
+            antagonistName = "A Dinosaur"
         End If
-        If number2 = 7 Then
-            thing1 = "Evil Face"
+        If antagonistIndex = 7 Then
+            antagonistName = "Evil Face"
         End If
-        If number2 = 8 Then
-            thing1 = "Normal Guy"
+        If antagonistIndex = 8 Then
+            antagonistName = "Normal Guy"
         End If
-        If number2 = 9 Then
-            thing1 = "Kung Fu Guy"
+        If antagonistIndex = 9 Then
+            antagonistName = "Kung Fu Guy"
         End If
-        If number2 = 10 Then
-            thing1 = "Dracula"
+        If antagonistIndex = 10 Then
+            antagonistName = "Dracula"
         End If
-        antagonist.text = thing1
+        antagonist.text = antagonistName
         ' 13 settings, numbered 0 to 12.
-        number3 = RandomNumber.Next(13)
-        If number3 = 0 Then
-            thing3 = "On the Moon"
+        locationIndex = RandomNumber.Next(13)
+        If locationIndex = 0 Then
+            locationName = "On the Moon"
         End If
-        If number3 = 1 Then
-            thing3 = "In the Sewers"
+        If locationIndex = 1 Then
+            locationName = "In the Sewers"
         End If
-        If number3 = 2 Then
-            thing3 = "On a pirate ship"
+        If locationIndex = 2 Then
+            locationName = "On a pirate ship"
         End If
-        If number3 = 3 Then
-            thing3 = "In a house"
+        If locationIndex = 3 Then
+            locationName = "In a house"
         End If
-        If number3 = 4 Then
-            thing3 = "At London"
+        If locationIndex = 4 Then
+            locationName = "At London"
         End If
-        If number3 = 5 Then
-            thing3 = "In the sea"
+        If locationIndex = 5 Then
+            locationName = "In the sea"
         End If
-        If number3 = 6 Then
-            thing3 = "At a pillow factory"
+        If locationIndex = 6 Then
+            locationName = "At a pillow factory"
         End If
-        If number3 = 7 Then
-            thing3 = "On a Dog's back"
+        If locationIndex = 7 Then
+            locationName = "On a Dog's back"
         End If
-        If number3 = 8 Then
-            thing3 = "On space"
+        If locationIndex = 8 Then
+            locationName = "On space"
         End If
-        If number3 = 9 Then
-            thing3 = "At Disneyworld"
+        If locationIndex = 9 Then
+            locationName = "At Disneyworld"
         End If
-        If number3 = 10 Then
-            thing3 = "Lost City"
+        If locationIndex = 10 Then
+            locationName = "Lost City"
         End If
-        If number3 = 11 Then
-            thing3 = "In a pyramid"
+        If locationIndex = 11 Then
+            locationName = "In a pyramid"
         End If
-        If number3 = 12 Then
-            thing3 = "In Hell"
+        If locationIndex = 12 Then
+            locationName = "In Hell"
         End If
-        local.Text = thing3
+        local.Text = locationName
 
         ' 12 attack methods, numbered 0 to 11.
-        number4 = RandomNumber.Next(12)
-        If number4 = 0 Then
-            thing2 = "with your imagination"
+        attackIndex = RandomNumber.Next(12)
+        If attackIndex = 0 Then
+            attackMethod = "with your imagination"
         End If
-        If number4 = 1 Then
-            thing2 = "shooting bees"
+        If attackIndex = 1 Then
+            attackMethod = "shooting bees"
         End If
-        If number4 = 2 Then
-            thing2 = "with a sword"
+        If attackIndex = 2 Then
+            attackMethod = "with a sword"
         End If
-        If number4 = 3 Then
-            thing2 = "you're defenseless"
+        If attackIndex = 3 Then
+            attackMethod = "you're defenseless"
         End If
-        If number4 = 4 Then
-            thing2 = "shaolin kung-fu"
+        If attackIndex = 4 Then
+            attackMethod = "shaolin kung-fu"
         End If
-        If number4 = 5 Then
-            thing2 = "with the power of words"
+        If attackIndex = 5 Then
+            attackMethod = "with the power of words"
         End If
-        If number4 = 6 Then
-            thing2 = "with your voice"
+        If attackIndex = 6 Then
+            attackMethod = "with your voice"
         End If
-        If number4 = 7 Then
-            thing2 = "with a hammer"
+        If attackIndex = 7 Then
+            attackMethod = "with a hammer"
         End If
-        If number4 = 8 Then
-            thing2 = "shooting fire"
+        If attackIndex = 8 Then
+            attackMethod = "shooting fire"
         End If
-        If number4 = 9 Then
-            thing2 = "destroy yourself"
+        If attackIndex = 9 Then
+            attackMethod = "destroy yourself"
         End If
-        If number4 = 10 Then
-            thing2 = "with the power of music"
+        If attackIndex = 10 Then
+            attackMethod = "with the power of music"
         End If
-        If number4 = 11 Then
-            thing2 = "stomping the enemies"
+        If attackIndex = 11 Then
+            attackMethod = "stomping the enemies"
         End If
-        attack.Text = thing2
+        attack.Text = attackMethod
 
-        Dim number11 As Integer
-        Dim number12 As Integer
+        Dim verbIndex As Integer
+        Dim targetIndex As Integer
         ' 15 verbs, numbered 0 to 14.
-        number11 = RandomNumber.Next(15)
+        verbIndex = RandomNumber.Next(15)
         ' 16 + 1 gives 17 targets, numbered 0 to 16. The verb and target are drawn separately, so
         ' any of 15 × 17 = 255 pairings can appear.
-        number12 = RandomNumber.Next(16 + 1)
-        If number11 = 0 Then
-            thing5 = "protect"
+        targetIndex = RandomNumber.Next(16 + 1)
+        If verbIndex = 0 Then
+            verb = "protect"
         End If
-        If number11 = 1 Then
-            thing5 = "destroy"
+        If verbIndex = 1 Then
+            verb = "destroy"
         End If
-        If number11 = 2 Then
-            thing5 = "gather all"
+        If verbIndex = 2 Then
+            verb = "gather all"
         End If
-        If number11 = 3 Then
-            thing5 = "repair"
+        If verbIndex = 3 Then
+            verb = "repair"
         End If
-        If number11 = 4 Then
-            thing5 = "kill"
+        If verbIndex = 4 Then
+            verb = "kill"
         End If
-        If number11 = 5 Then
-            thing5 = "steal all"
+        If verbIndex = 5 Then
+            verb = "steal all"
         End If
-        If number11 = 6 Then
-            thing5 = "stop"
+        If verbIndex = 6 Then
+            verb = "stop"
         End If
-        If number11 = 7 Then
-            thing5 = "clean all"
+        If verbIndex = 7 Then
+            verb = "clean all"
         End If
-        If number11 = 8 Then
-            thing5 = "make friends with"
+        If verbIndex = 8 Then
+            verb = "make friends with"
         End If
-        If number11 = 9 Then
-            thing5 = "burn"
+        If verbIndex = 9 Then
+            verb = "burn"
         End If
-        If number11 = 10 Then
-            thing5 = "arrest"
+        If verbIndex = 10 Then
+            verb = "arrest"
         End If
-        If number11 = 11 Then
-            thing5 = "punish"
+        If verbIndex = 11 Then
+            verb = "punish"
         End If
-        If number11 = 12 Then
-            thing5 = "humiliate"
+        If verbIndex = 12 Then
+            verb = "humiliate"
         End If
-        If number11 = 13 Then
-            thing5 = "listen to"
+        If verbIndex = 13 Then
+            verb = "listen to"
         End If
-        If number11 = 14 Then
-            thing5 = "eat all"
+        If verbIndex = 14 Then
+            verb = "eat all"
         End If
-        If number12 = 0 Then
-            thing4 = "sharks"
+        If targetIndex = 0 Then
+            target = "sharks"
         End If
-        If number12 = 1 Then
-            thing4 = "world"
+        If targetIndex = 1 Then
+            target = "world"
         End If
-        If number12 = 2 Then
-            thing4 = "presidents"
+        If targetIndex = 2 Then
+            target = "presidents"
         End If
-        If number12 = 3 Then
-            thing4 = "cars"
+        If targetIndex = 3 Then
+            target = "cars"
         End If
-        If number12 = 4 Then
-            thing4 = "spaceships"
+        If targetIndex = 4 Then
+            target = "spaceships"
         End If
-        If number12 = 5 Then
-            thing4 = "sand"
+        If targetIndex = 5 Then
+            target = "sand"
         End If
-        If number12 = 6 Then
-            thing4 = "trees"
+        If targetIndex = 6 Then
+            target = "trees"
         End If
-        If number12 = 7 Then
-            thing4 = "ice cream men"
+        If targetIndex = 7 Then
+            target = "ice cream men"
         End If
-        If number12 = 8 Then
-            thing4 = "communists"
+        If targetIndex = 8 Then
+            target = "communists"
         End If
-        If number12 = 9 Then
-            thing4 = "nazis"
+        If targetIndex = 9 Then
+            target = "nazis"
         End If
-        If number12 = 10 Then
-            thing4 = "penguins"
+        If targetIndex = 10 Then
+            target = "penguins"
         End If
-        If number12 = 11 Then
-            thing4 = "rappers"
+        If targetIndex = 11 Then
+            target = "rappers"
         End If
-        If number12 = 12 Then
-            thing4 = "Who"
+        If targetIndex = 12 Then
+            target = "Who"
         End If
-        If number12 = 13 Then
-            thing4 = "Moon"
+        If targetIndex = 13 Then
+            target = "Moon"
         End If
-        If number12 = 14 Then
-            thing4 = "stars"
+        If targetIndex = 14 Then
+            target = "stars"
         End If
-        If number12 = 15 Then
-            thing4 = "horses"
+        If targetIndex = 15 Then
+            target = "horses"
         End If
-        If number12 = 16 Then
-            thing4 = "food"
+        If targetIndex = 16 Then
+            target = "food"
         End If
 
-        ' For example, number11 = 1 and number12 = 13 give "destroy the Moon".
-        mission.Text = thing5 & " the " & thing4
+        ' For example, verbIndex = 1 and targetIndex = 13 give "destroy the Moon".
+        mission.Text = verb & " the " & target
     End Sub
  
 End Class
