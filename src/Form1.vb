@@ -65,7 +65,7 @@ Public Class Form1
         If protagonistIndex = 11 Then
             protagonistName = "Gorilla"
         End If
-        protagonist.text = protagonistName
+        protagonist.Text = protagonistName
         ' 11 antagonists, numbered 0 to 10.
         antagonistIndex = RandomNumber.Next(11)
         If antagonistIndex = 0 Then
@@ -101,7 +101,7 @@ Public Class Form1
         If antagonistIndex = 10 Then
             antagonistName = "Dracula"
         End If
-        antagonist.text = antagonistName
+        antagonist.Text = antagonistName
         ' 13 settings, numbered 0 to 12.
         locationIndex = RandomNumber.Next(13)
         If locationIndex = 0 Then
