@@ -189,9 +189,9 @@ Public Class Form1
         Dim targetIndex As Integer
         ' 15 verbs, numbered 0 to 14.
         verbIndex = RandomNumber.Next(15)
-        ' 16 + 1 gives 17 targets, numbered 0 to 16. The verb and target are drawn separately, so
+        ' 17 targets, numbered 0 to 16. The verb and target are drawn separately, so
         ' any of 15 × 17 = 255 pairings can appear.
-        targetIndex = RandomNumber.Next(16 + 1)
+        targetIndex = RandomNumber.Next(17)
         If verbIndex = 0 Then
             verb = "protect"
         End If
