@@ -26,8 +26,8 @@ Public Class Form1
         Dim locationIndex As Integer
         Dim attackIndex As Integer
         ' Next(n) returns 0 to n - 1, so the bound must equal the number of If branches that
-        ' follow: here 12 entries, 0 to 11. A larger bound would leave protagonistName as Nothing
-        ' and the label blank on some clicks. A smaller one makes the last entries unreachable.
+        ' follow: here 12 entries, 0 to 11. A larger bound would leave protagonistName as Nothing and the
+        ' label blank on some clicks. A smaller one makes the last entries unreachable.
         protagonistIndex = RandomNumber.Next(12)
         If protagonistIndex = 0 Then
             protagonistName = "Yellow Jogger"
